@@ -1,0 +1,20 @@
+Partial Friend Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Dim n As Integer
+
+    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+
+        Dim Ctrl As Control = New Button()
+        Ctrl.Name = "CmdTurno"
+        ' Added last, so it lies below overlapping designer controls.
+        Controls.Add(Ctrl)
+
+        ' Four slots, 0 to 3, all Nothing.
+        Dim c(3) As TextBox
+
+        n = 3
+
+
+    End Sub
+End Class

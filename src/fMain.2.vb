@@ -1,0 +1,772 @@
+Option Strict Off
+Option Explicit On
+
+Imports VB = Microsoft.VisualBasic
+Imports Microsoft.VisualBasic.Compatibility
+Partial Friend Class fMain
+	Inherits System.Windows.Forms.Form
+	''' <summary>
+	''' Machines 1 to 4 share one layout. All per-row extras and the extra group of boxes are
+	''' hidden, and the downtime label lists two causes.
+	''' </summary>
+	Private Sub cmdMacchina1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMacchina1.Click
+		
+		Dim dCount As Short
+		' Index_M selects the machine whose bit stopMacchina pulses.
+		Index_M = 1
+
+		' Every machine handler sets the same visibility flags, so the result does not depend on
+		' which machine was shown before.
+		For dCount = 0 To 8
+			Text7(dCount).Visible = False
+			Text8(dCount).Visible = False
+			Text9(dCount).Visible = False
+			Text10(dCount).Visible = False
+			Text11(dCount).Visible = False
+			Label10(dCount).Visible = False
+			' Label11 may still carry the text set by machine 6 or 7. It is hidden here, so that
+			' text never shows.
+			Label11(dCount).Visible = False
+			Label12(dCount).Visible = False
+			Label13(dCount).Visible = False
+			Label14(dCount).Visible = False
+			Text6(dCount).Visible = False
+			Label9(dCount).Visible = False
+			Text14(dCount).Visible = False
+			Label17(dCount).Visible = False
+			Label16(dCount).Text = "Min Fermo (Anomalia+Manuale)"
+		Next 
+		
+		TextBox15.Visible = False
+		Label31.Visible = False
+		
+		TextBox14.Visible = False
+		Label30.Visible = False
+		
+		TextBox11.Visible = False
+		Label27.Visible = False
+		
+		TextBox10.Visible = False
+		Label26.Visible = False
+		
+		TextBox12.Visible = False
+		Label28.Visible = False
+		
+		TextBox8.Visible = False
+		Label24.Visible = False
+		
+		TextBox7.Visible = False
+		Label23.Visible = False
+		
+		TextBox9.Visible = False
+		Label25.Visible = False
+		
+		TextBox13.Visible = False
+		Label29.Visible = False
+		
+		Call ImpostaColore()
+		
+	End Sub
+	
+	''' <summary>
+	''' Same layout as machine 1.
+	''' </summary>
+	Private Sub cmdMacchina2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMacchina2.Click
+        
+		Dim dCount As Short
+		Index_M = 2
+
+		For dCount = 0 To 8
+			Text7(dCount).Visible = False
+			Text8(dCount).Visible = False
+			Text9(dCount).Visible = False
+			Text10(dCount).Visible = False
+			Text11(dCount).Visible = False
+			Label10(dCount).Visible = False
+			Label11(dCount).Visible = False
+			Label12(dCount).Visible = False
+			Label13(dCount).Visible = False
+			Label14(dCount).Visible = False
+			Text6(dCount).Visible = False
+			Label9(dCount).Visible = False
+			Text14(dCount).Visible = False
+			Label17(dCount).Visible = False
+			Label16(dCount).Text = "Min Fermo (Anomalia+Manuale)"
+		Next 
+		
+		TextBox15.Visible = False
+		Label31.Visible = False
+		
+		TextBox14.Visible = False
+		Label30.Visible = False
+		
+		TextBox11.Visible = False
+		Label27.Visible = False
+		
+		TextBox10.Visible = False
+		Label26.Visible = False
+		
+		TextBox12.Visible = False
+		Label28.Visible = False
+		
+		TextBox8.Visible = False
+		Label24.Visible = False
+		
+		TextBox7.Visible = False
+		Label23.Visible = False
+		
+		TextBox9.Visible = False
+		Label25.Visible = False
+		
+		TextBox13.Visible = False
+		Label29.Visible = False
+		
+		Call ImpostaColore()
+		
+	End Sub
+	
+	''' <summary>
+	''' Same layout as machine 1.
+	''' </summary>
+	Private Sub cmdMacchina3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMacchina3.Click
+        
+		Dim dCount As Short
+		Index_M = 3
+
+		For dCount = 0 To 8
+			Text7(dCount).Visible = False
+			Text8(dCount).Visible = False
+			Text9(dCount).Visible = False
+			Text10(dCount).Visible = False
+			Text11(dCount).Visible = False
+			Label10(dCount).Visible = False
+			Label11(dCount).Visible = False
+			Label12(dCount).Visible = False
+			Label13(dCount).Visible = False
+			Label14(dCount).Visible = False
+			Text6(dCount).Visible = False
+			Label9(dCount).Visible = False
+			Text14(dCount).Visible = False
+			Label17(dCount).Visible = False
+			Label16(dCount).Text = "Min Fermo (Anomalia+Manuale)"
+		Next 
+		
+		TextBox15.Visible = False
+		Label31.Visible = False
+		
+		TextBox14.Visible = False
+		Label30.Visible = False
+		
+		TextBox11.Visible = False
+		Label27.Visible = False
+		
+		TextBox10.Visible = False
+		Label26.Visible = False
+		
+		TextBox12.Visible = False
+		Label28.Visible = False
+		
+		TextBox8.Visible = False
+		Label24.Visible = False
+		
+		TextBox7.Visible = False
+		Label23.Visible = False
+		
+		TextBox9.Visible = False
+		Label25.Visible = False
+		
+		TextBox13.Visible = False
+		Label29.Visible = False
+		
+		Call ImpostaColore()
+		
+	End Sub
+	
+	''' <summary>
+	''' Same layout as machine 1.
+	''' </summary>
+	Private Sub cmdMacchina4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMacchina4.Click
+        
+		
+		Dim dCount As Short
+		Index_M = 4
+
+		For dCount = 0 To 8
+			Text7(dCount).Visible = False
+			Text8(dCount).Visible = False
+			Text9(dCount).Visible = False
+			Text10(dCount).Visible = False
+			Text11(dCount).Visible = False
+			Label10(dCount).Visible = False
+			Label11(dCount).Visible = False
+			Label12(dCount).Visible = False
+			Label13(dCount).Visible = False
+			Label14(dCount).Visible = False
+			Text6(dCount).Visible = False
+			Label9(dCount).Visible = False
+			Text14(dCount).Visible = False
+			Label17(dCount).Visible = False
+			Label16(dCount).Text = "Min Fermo (Anomalia+Manuale)"
+		Next 
+		
+		TextBox15.Visible = False
+		Label31.Visible = False
+		
+		TextBox14.Visible = False
+		Label30.Visible = False
+		
+		TextBox11.Visible = False
+		Label27.Visible = False
+		
+		TextBox10.Visible = False
+		Label26.Visible = False
+		
+		TextBox12.Visible = False
+		Label28.Visible = False
+		
+		TextBox8.Visible = False
+		Label24.Visible = False
+		
+		TextBox7.Visible = False
+		Label23.Visible = False
+		
+		TextBox9.Visible = False
+		Label25.Visible = False
+		
+		TextBox13.Visible = False
+		Label29.Visible = False
+		
+		Call ImpostaColore()
+		
+	End Sub
+	
+	''' <summary>
+	''' Machine 5 shows the extra group of boxes and adds a third cause to the downtime label, but
+	''' still hides all per-row extras.
+	''' </summary>
+	Private Sub cmdMacchina5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMacchina5.Click
+        
+		Dim dCount As Short
+		
+		Index_M = 5
+		For dCount = 0 To 8
+			Text7(dCount).Visible = False
+			Text8(dCount).Visible = False
+			Text9(dCount).Visible = False
+			Text10(dCount).Visible = False
+			Text11(dCount).Visible = False
+			Label10(dCount).Visible = False
+			Label11(dCount).Visible = False
+			Label12(dCount).Visible = False
+			Label13(dCount).Visible = False
+			Label14(dCount).Visible = False
+			Text6(dCount).Visible = False
+			Label9(dCount).Visible = False
+			Text14(dCount).Visible = False
+			Label17(dCount).Visible = False
+			Label16(dCount).Text = "Min Fermo (Anomalia+Manuale+Generico)"
+		Next 
+		
+		TextBox15.Visible = True
+		Label31.Visible = True
+		
+		TextBox14.Visible = True
+		Label30.Visible = True
+		
+		TextBox13.Visible = True
+		Label29.Visible = True
+		
+		TextBox11.Visible = True
+		Label27.Visible = True
+		
+		TextBox10.Visible = True
+		Label26.Visible = True
+		
+		TextBox12.Visible = True
+		Label28.Visible = True
+		
+		TextBox8.Visible = True
+		Label24.Visible = True
+		
+		TextBox7.Visible = True
+		Label23.Visible = True
+		
+		TextBox9.Visible = True
+		Label25.Visible = True
+		
+		Call ImpostaColore()
+		
+	End Sub
+	
+	''' <summary>
+	''' Machine 6 shows Text8, Text9 and Text10 on each row with their labels, and relabels Label11
+	''' on each row.
+	''' </summary>
+	Private Sub cmdMacchina6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMacchina6.Click
+        
+		Dim dCount As Short
+		Index_M = 6
+
+		For dCount = 0 To 8
+			Text7(dCount).Visible = False
+			Text8(dCount).Visible = True
+			Text9(dCount).Visible = True
+			Text10(dCount).Visible = True
+			Text11(dCount).Visible = False
+			Label10(dCount).Visible = False
+			Label11(dCount).Visible = True
+			Label12(dCount).Visible = True
+			Label13(dCount).Visible = True
+			Label14(dCount).Visible = False
+			Text6(dCount).Visible = False
+			Label9(dCount).Visible = False
+			Text14(dCount).Visible = False
+			Label17(dCount).Visible = False
+			Label16(dCount).Text = "Min Fermo (Anomalia+Manuale+Generico)"
+			Label11(dCount).Text = "Min. att. semipallet"
+		Next 
+		
+		TextBox13.Visible = True
+		Label29.Visible = True
+		
+		TextBox15.Visible = True
+		Label31.Visible = True
+		
+		TextBox14.Visible = True
+		Label30.Visible = True
+		
+		TextBox11.Visible = True
+		Label27.Visible = True
+		
+		TextBox10.Visible = True
+		Label26.Visible = True
+		
+		TextBox12.Visible = True
+		Label28.Visible = True
+		
+		TextBox8.Visible = True
+		Label24.Visible = True
+		
+		TextBox7.Visible = True
+		Label23.Visible = True
+		
+		TextBox9.Visible = True
+		Label25.Visible = True
+		
+		Call ImpostaColore()
+		
+	End Sub
+	
+	''' <summary>
+	''' Machine 7 differs from machine 6 by showing Text11 and Label14 instead of Text10 and
+	''' Label13, and by using its own Label11 text.
+	''' </summary>
+	Private Sub cmdMacchina7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMacchina7.Click
+        
+		
+		Dim dCount As Short
+		Index_M = 7
+		For dCount = 0 To 8
+			Text7(dCount).Visible = False
+			Text8(dCount).Visible = True
+			Text9(dCount).Visible = True
+			Text10(dCount).Visible = False
+			Text11(dCount).Visible = True
+			Label10(dCount).Visible = False
+			Label11(dCount).Visible = True
+			Label12(dCount).Visible = True
+			Label13(dCount).Visible = False
+			Label14(dCount).Visible = True
+			Text6(dCount).Visible = False
+			Label9(dCount).Visible = False
+			Text14(dCount).Visible = False
+			Label17(dCount).Visible = False
+			Label16(dCount).Text = "Min Fermo (Anomalia+Manuale+Generico)"
+			Label11(dCount).Text = "Min. att. coperchi"
+		Next 
+		
+		TextBox13.Visible = True
+		Label29.Visible = True
+		
+		TextBox15.Visible = True
+		Label31.Visible = True
+		
+		TextBox14.Visible = True
+		Label30.Visible = True
+		
+		TextBox11.Visible = True
+		Label27.Visible = True
+		
+		TextBox10.Visible = True
+		Label26.Visible = True
+		
+		TextBox12.Visible = True
+		Label28.Visible = True
+		
+		TextBox8.Visible = True
+		Label24.Visible = True
+		
+		TextBox7.Visible = True
+		Label23.Visible = True
+		
+		TextBox9.Visible = True
+		Label25.Visible = True
+		ImpostaColore()
+		
+	End Sub
+	
+	Private Sub Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Start.Click
+		Dim Index As Short = Start.GetIndex(eventSender)
+		
+		
+		mybtnReadDB_Byte()
+		
+	End Sub
+	Private Sub Start1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Start1.Click
+		Dim Index As Short = Start1.GetIndex(eventSender)
+		
+		' Flips ackError between 0 and 1; any other value becomes 0.
+		ackError = VB.IIf(ackError = 0, 1, 0)
+		
+	End Sub
+	Private Sub stopMacchina_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles stopMacchina.Click
+		
+        
+		Dim iMin As Double
+		Dim i As Integer
+		Dim Args As String
+		Dim Messaggio As String
+		Dim sDefault As String
+		Dim iResult As String
+		Dim iLastTimer As Double
+        
+		Args = "password ARRESTA MACCHINA"
+		Messaggio = "inserisci password"
+		sDefault = ""
+		' Without a configured stop password, a built-in one is used, so the comparison below
+		' always has a non-empty value to match.
+		If StopPassword = vbNullString Or StopPassword = "" Then
+			StopPassword = "sacchi"
+		End If
+		iResult = InputBox(Messaggio, Args, sDefault, -1, -1)
+		
+		' InputBox returns an empty string when cancelled. Cancel and an empty entry therefore
+		' both become sDefault, which never matches the non-empty password.
+		If iResult = vbNullString Then
+			iResult = sDefault
+		End If
+		
+		' Leading and trailing spaces are ignored on both sides. A wrong entry returns before any
+		' bit changes or any PLC write.
+		If LTrim(RTrim(iResult)) <> LTrim(RTrim(StopPassword)) Then
+			Exit Sub
+		End If
+        ' CommandStop is indexed from 0 per machine while CommStop is indexed by Index_M directly,
+        ' so machine 1 drives bit 1. In the shown code, bit 0 is set only by the read at load.
+        ' Each accepted password flips CommandStop between 0 and 1, and any other value becomes 0.
+        CommandStop(Index_M - 1) = VB.IIf(CommandStop(Index_M - 1) = 0, 1, 0)
+        CommStop(Index_M) = 1
+        ' Rebuild the byte from CommStop(0..7), with bit i weighted 2^i. With CommStop(1) and
+        ' CommStop(3) set, the value is 2 + 8 = 10. Eight 0/1 entries keep the result within
+        ' 0..255.
+        CommStop_int = 0
+        For i = 0 To 7
+            CommStop_int = CommStop_int + (CommStop(i) * (2 ^ i))
+        Next
+        
+        ImpostaColore()
+        ' The PLC sees a pulse: the byte goes out with this machine's bit set, stays for
+        ' userTimePlsStop seconds, then goes out again with the bit cleared. Both writes send all
+        ' eight bits, so the other machines' bits are rewritten each time with the values they
+        ' currently hold.
+        mybtnWriteDBBYTE(30, 2, CommStop_int)
+        ' VB.Timer counts seconds since midnight, so userTimePlsStop is in seconds. The wait spins
+        ' on the UI thread, so the form neither repaints nor handles input until the pulse ends.
+        iLastTimer = VB.Timer()
+        iMin = iLastTimer + userTimePlsStop
+        While VB.Timer() < iMin
+        End While
+        
+        ' Only this machine's bit is cleared. Bits held for other machines stay as they were and
+        ' are written back unchanged.
+        CommStop(Index_M) = 0
+        CommStop_int = 0
+        For i = 0 To 7
+            CommStop_int = CommStop_int + (CommStop(i) * (2 ^ i))
+        Next
+        
+        mybtnWriteDBBYTE(30, 2, CommStop_int)
+        ImpostaColore()
+	End Sub
+	
+	Private Sub fMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		
+        Dim iLeft As Integer
+		Dim iScaledHeight As Integer
+		Dim iHeight As Short
+		Dim FontSize As Single
+		Dim dCount As Short
+	    Dim CommIntTMP As Integer 
+        Dim FactorScaleX As Double
+		Dim FactorScaleY As Double
+		Dim arrFontSize(5) As Object
+        Dim arrLabels(5) As Object
+        Dim dbPosX As Object
+        Dim MyScale As System.Drawing.SizeF
+	
+		
+		'posizioni
+		Me.Width = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width) * 1)
+		Me.Height = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height) * 1)
+		Me.Left = VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width) - VB6.PixelsToTwipsX(Me.Width)) / 2)
+		Me.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height) - VB6.PixelsToTwipsY(Me.Height)) / 2)
+		
+		' stopMacchina indexes with Index_M - 1, so 0 would give index -1. Machine 1 becomes the
+		' default selection.
+		If Index_M = 0 Then
+			Index_M = 1
+		End If
+		
+		' One-digit numbers get a leading space so they line up with two-digit ones. Index_T = 7
+		' gives " 8", " 9" and "10".
+		TextBox1.Text = VB.IIf((Index_T + 1) >= 10, CStr(Index_T + 1), " " & CStr(Index_T + 1))
+		TextBox2.Text = VB.IIf((Index_T + 2) >= 10, CStr(Index_T + 2), " " & CStr(Index_T + 2))
+		TextBox3.Text = VB.IIf((Index_T + 3) >= 10, CStr(Index_T + 3), " " & CStr(Index_T + 3))
+		
+        
+        Call ImpostaColore()
+        
+        For dCount = 0 To 8
+            Text7(dCount).Visible = False
+            Text8(dCount).Visible = False
+            Text9(dCount).Visible = False
+            Text10(dCount).Visible = False
+            Text11(dCount).Visible = False
+            Label10(dCount).Visible = False
+            Label11(dCount).Visible = False
+            Label12(dCount).Visible = False
+            Label13(dCount).Visible = False
+            Label14(dCount).Visible = False
+            Text6(dCount).Visible = False
+            Label9(dCount).Visible = False
+            Text14(dCount).Visible = False
+            Label17(dCount).Visible = False
+            Label16(dCount).Text = "Min Fermo (Anomalia+Manuale)"
+        Next
+        
+        TextBox15.Visible = False
+        Label31.Visible = False
+        
+        TextBox14.Visible = False
+        Label30.Visible = False
+        
+        TextBox13.Visible = False
+        Label29.Visible = False
+        
+        TextBox11.Visible = False
+        Label27.Visible = False
+        
+        TextBox10.Visible = False
+        Label26.Visible = False
+        
+        TextBox12.Visible = False
+        Label28.Visible = False
+        
+        TextBox8.Visible = False
+        Label24.Visible = False
+        
+        TextBox7.Visible = False
+        Label23.Visible = False
+        
+        TextBox9.Visible = False
+        Label25.Visible = False
+		
+		' Every value box is display only, so the operator cannot type into the PLC figures.
+		For dCount = 0 To 8
+			Text1(dCount).ReadOnly = True
+			Text2(dCount).ReadOnly = True
+			Text4(dCount).ReadOnly = True
+			Text5(dCount).ReadOnly = True
+			Text6(dCount).ReadOnly = True
+			Text7(dCount).ReadOnly = True
+			Text8(dCount).ReadOnly = True
+			Text9(dCount).ReadOnly = True
+			Text10(dCount).ReadOnly = True
+			Text11(dCount).ReadOnly = True
+			Text12(dCount).ReadOnly = True
+			Text13(dCount).ReadOnly = True
+			Text14(dCount).ReadOnly = True
+		Next 
+		
+		For dCount = 0 To 2
+			Text15(dCount).ReadOnly = True
+			Text16(dCount).ReadOnly = True
+		Next 
+		
+		TextBox1.ReadOnly = True
+		TextBox2.ReadOnly = True
+		TextBox3.ReadOnly = True
+		
+		TextBox7.ReadOnly = True
+		TextBox8.ReadOnly = True
+		TextBox9.ReadOnly = True
+		TextBox10.ReadOnly = True
+		TextBox11.ReadOnly = True
+		TextBox12.ReadOnly = True
+		TextBox13.ReadOnly = True
+		
+		TextBox14.ReadOnly = True
+		TextBox15.ReadOnly = True
+		TextBox16.ReadOnly = True
+		TextBox17.ReadOnly = True
+		TextBox18.ReadOnly = True
+		TextBox19.ReadOnly = True
+		TextBox20.ReadOnly = True
+		TextBox21.ReadOnly = True
+		
+		frmMain.ReadIni()
+		
+		'init pos
+		FactorScaleX = userWidth * 1.4322917 / Me.Width
+		FactorScaleY = userHeight * 1.3888889 / Me.Height
+        
+        dbPosX = 3950
+
+        iHeight = 450
+
+        ' Rows 3 to 8 are placed in twips before Me.Scale, so the scale applies to them as well.
+        ' Rows are 840 apart, with an extra 480 after row 5: tops are 3950, 4790, 5630, then 6950,
+        ' 7790, 8630. Text2 sits 50 below Text1, and the data boxes sit iHeight (450) below it.
+        For dCount = 3 To 8
+
+            Text1(dCount).Top = VB6.TwipsToPixelsY(dbPosX)
+            Text2(dCount).Top = VB6.TwipsToPixelsY(dbPosX + 50)
+            Text4(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text5(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text6(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text7(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text8(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text9(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text10(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text11(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text12(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text13(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text14(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            
+
+            dbPosX = IIf(dCount = 5, dbPosX + 840 + 480, dbPosX + 840)
+        Next
+        
+		' Control.Scale moves and resizes the controls but leaves font sizes alone, so fonts are
+		' set separately in the loop below.
+		MyScale = New System.Drawing.SizeF(CSng(FactorScaleX), CSng(FactorScaleY))
+		Me.Scale(MyScale)
+        
+		iLeft = Me.Width * FactorScaleX
+		iScaledHeight = Me.Height * FactorScaleY
+		
+		For dCount = 0 To 8
+            
+			If dCount = 0 Then
+                ' Font size follows userWidth relative to the form width. Equal widths give 10
+                ' points, or 15 for Label3 and Label5. A userWidth of 0 gives a size of 0, which
+                ' the Font constructor rejects with an exception.
+                FontSize = (userWidth * 10) / Me.Width
+                TextBox15.Font = New System.Drawing.Font(TextBox15.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label31.Font = New System.Drawing.Font(Label31.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox14.Font = New System.Drawing.Font(TextBox14.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label30.Font = New System.Drawing.Font(Label30.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox13.Font = New System.Drawing.Font(TextBox13.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label29.Font = New System.Drawing.Font(Label29.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox11.Font = New System.Drawing.Font(TextBox11.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label27.Font = New System.Drawing.Font(Label27.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox10.Font = New System.Drawing.Font(TextBox10.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label26.Font = New System.Drawing.Font(Label26.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox12.Font = New System.Drawing.Font(TextBox12.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label28.Font = New System.Drawing.Font(Label28.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox8.Font = New System.Drawing.Font(TextBox8.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label24.Font = New System.Drawing.Font(Label24.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox7.Font = New System.Drawing.Font(TextBox7.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label23.Font = New System.Drawing.Font(Label23.Font.Name, FontSize, _Text2_0.Font.Style)
+
+                TextBox9.Font = New System.Drawing.Font(TextBox9.Font.Name, FontSize, _Text2_0.Font.Style)
+                Label25.Font = New System.Drawing.Font(Label25.Font.Name, FontSize, _Text2_0.Font.Style)
+
+            End If
+			
+            FontSize = (userWidth * 15) / Me.Width
+			
+			Label3(dCount).Font = New System.Drawing.Font(Label3(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label5(dCount).Font = New System.Drawing.Font(Label5(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+			
+			FontSize = (userWidth * 10) / Me.Width
+
+            Text1(dCount).Font = New System.Drawing.Font(Text1(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text2(dCount).Font = New System.Drawing.Font(Text2(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text4(dCount).Font = New System.Drawing.Font(Text4(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text5(dCount).Font = New System.Drawing.Font(Text5(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text6(dCount).Font = New System.Drawing.Font(Text6(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text7(dCount).Font = New System.Drawing.Font(Text7(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text8(dCount).Font = New System.Drawing.Font(Text8(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text9(dCount).Font = New System.Drawing.Font(Text9(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text10(dCount).Font = New System.Drawing.Font(Text10(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text11(dCount).Font = New System.Drawing.Font(Text11(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text12(dCount).Font = New System.Drawing.Font(Text12(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text13(dCount).Font = New System.Drawing.Font(Text13(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Text14(dCount).Font = New System.Drawing.Font(Text14(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            ' Label4 keeps the style of _Label4_0; every other control takes the style of
+            ' _Text2_0.
+            Label4(dCount).Font = New System.Drawing.Font(Label4(dCount).Font.Name, FontSize, _Label4_0.Font.Style)
+            Label6(dCount).Font = New System.Drawing.Font(Label6(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label8(dCount).Font = New System.Drawing.Font(Label8(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label9(dCount).Font = New System.Drawing.Font(Label9(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label10(dCount).Font = New System.Drawing.Font(Label10(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label11(dCount).Font = New System.Drawing.Font(Label11(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label12(dCount).Font = New System.Drawing.Font(Label12(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label13(dCount).Font = New System.Drawing.Font(Label13(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label14(dCount).Font = New System.Drawing.Font(Label14(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label15(dCount).Font = New System.Drawing.Font(Label15(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label16(dCount).Font = New System.Drawing.Font(Label16(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+            Label17(dCount).Font = New System.Drawing.Font(Label17(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
+		Next 
+		
+		' configurazione
+		Me.Show()
+		
+		PLC_Node.sConnessione = "/S7OLINE"
+		PLC_Node.sPLC_IP = CheckIdent_PLC()
+		
+		tmrReadPlc.Interval = 1000
+		tmrReadPlc.Enabled = True
+		mybtnConnessionePLC()
+        ' The decode below assumes this read leaves the current PLC word in CommStop_int. The
+        ' pulse logic then starts from the PLC's bits instead of all zeros.
+        mybtnReadDBByte(200, 30, 2, 2)
+        CommIntTMP = CommStop_int
+        ' dCount runs from 8 to 15 but is only used as dCount - 8, filling CommStop(0..7) lowest
+        ' bit first. A word of 10 gives CommStop(1) = 1 and CommStop(3) = 1. Bits above 7 are
+        ' dropped.
+        For dCount = 8 To 15
+            CommStop(dCount - 8) = CommIntTMP Mod 2
+            CommIntTMP = CommIntTMP \ 2
+        Next
+        
+    End Sub
+	
+	Private Sub fMain_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+		
+		cleanUp(PLC_Node)
+		
+	End Sub
+	Public Sub mnuAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAbout.Click
+		
+	End Sub
+	
+End Class

@@ -1,0 +1,419 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+Imports Microsoft.VisualBasic.PowerPacks
+Imports System.Timers
+Imports Microsoft.VisualBasic.Compatibility
+Imports System.ComponentModel
+
+Partial Friend Class fMain
+	Inherits System.Windows.Forms.Form
+
+	'===========================================
+	'= Flag Utilizzati
+	'=
+    'Ulteriori
+    '
+
+    '==============================
+
+    '================================
+    Public Sub mnueSearch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnueSearch.Click
+
+    End Sub
+
+    '================================
+    Public Sub mnufExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnufExit.Click
+		'
+		'= Chiude il Form ed esce
+		'=
+		'=======================
+		'=
+		End
+        '
+	End Sub
+
+    '=======================================
+    Public Sub mnuPlcConn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuPlcConn.Click
+        '
+        tmrReadPlc.Enabled = False
+
+        Dim promptTxt As String = "inserisci password"
+        Dim retTxt As String = ""  'default text
+        Dim titleTxt As String = "password"
+        Dim value As String
+        ' With no password set, a built-in default is used, so the check below always compares
+        ' against some text.
+        If modLibNoDave.userPassword Is Nothing Or modLibNoDave.userPassword Is "" Then modLibNoDave.userPassword = "operatore"
+        value = InputBox(promptTxt, titleTxt, retTxt)
+
+        ' A cancelled prompt returns an empty string, which is replaced by the default text before
+        ' the comparison.
+        If value Is "" Then value = retTxt 'input was canceled
+        'controllo correttezza;
+        If Not (LTrim(RTrim(value)) = LTrim(RTrim(modLibNoDave.userPassword))) Then
+            ' Polling was stopped before the modal prompt so no read runs while it is open; it
+            ' must be restarted on this early exit too, or reading stays off.
+            tmrReadPlc.Enabled = True
+            Exit Sub
+        End If
+
+        frmMain.Show()
+        '
+        mybtnConnessionePLC()
+        ' Polling resumes only after the connect or disconnect below has finished.
+        tmrReadPlc.Enabled = True
+
+        '
+    End Sub
+
+    '=================================
+    Public Sub mybtnConnessionePLC()
+        '
+        Dim iRetValue As Short
+        '
+        PLC_Node.sPLC_IP = CheckIdent_PLC()
+        '
+        If PLC_Node.dConn > 0 Then
+            '
+            cleanUp(PLC_Node)
+            ' The same menu item is a toggle: an open connection (dConn > 0) is closed instead of
+            ' being opened again.
+            StatusBar1.Text = "Disconnessione eseguita " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
+            '
+        Else
+            '
+            iRetValue = initHardware(PLC_Node)
+            ' A negative return from initHardware means the hardware did not start, so initPlcConn
+            ' runs only after a successful init.
+            If iRetValue < 0 Then
+                StatusBar1.Text = "Errore Init hardware " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
+            Else
+                initPlcConn(PLC_Node)
+                StatusBar1.Text = "Operazione eseguita " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
+            End If
+        End If
+        '
+    End Sub
+
+
+    '
+    '=============================
+    Private Sub mybtnWriteMerkerBYTE()
+        '
+        Dim sMessage As String
+        Dim sDatoAppo() As Byte
+        Dim iStartAdr As Short
+        Dim iCommand As Short
+        '
+10:     On Error GoTo errWriteMerker_PLC
+        '
+20:     PLC_Node.sPLC_IP = CheckIdent_PLC()
+        '
+        iStartAdr = 61 'Mw_Comm_Way
+        ' CommStop_int is set only by a successful DB read, so this writes the last value read
+        ' back to marker byte 61.
+        iCommand = CommStop_int  'Caricato in precendete funzione
+        '
+30:     If iStartAdr < 0 Then Exit Sub '= Esce senza errore
+        ' Negative values leave without writing and without touching the status bar.
+        If iCommand < 0 Then Exit Sub '= Esce senza errore
+        '
+40:     ReDim sDatoAppo(0)
+        ' Short to Byte is range-checked, so a value above 255 raises an error and goes to the
+        ' handler instead of being written.
+        sDatoAppo(0) = iCommand
+        '
+50:     WriteMerker_PLC(PLC_Node, iStartAdr, 1, sDatoAppo)
+
+        '
+        If PLC_Node.retval = 0 Then '= Operazione Eseguita correttamente
+60:         StatusBar1.Text = "Scrittura MERKER - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
+        Else
+            StatusBar1.Text = "Scrittura MERKER - Errore num  in " & PLC_Node.lUsedTime & " msec"
+        End If
+        '
+fineWriteMerker:
+        ' Keeps the normal path out of the handler; the handler reports Erl, the last numbered
+        ' label (10-60) reached.
+        Exit Sub
+        '
+errWriteMerker_PLC:
+        '
+        sMessage = "Errore num. " & Err.Number & " - Linea " & Erl() & " - " & Err.Description
+        '
+        MsgBox(sMessage, MsgBoxStyle.OkOnly + MsgBoxStyle.ApplicationModal, "Scrittura Merker Byte")
+        '
+        Resume fineWriteMerker
+        '
+    End Sub
+
+    '
+    '=============================
+    Private Function CheckIdent_PLC() As String
+        '
+        '= Funzione che restituisce IP PLC scelto
+        '= Legge il radio sulle interfacce Profibus
+        '= e inizializza varibili di connessione
+        '
+        PLC_Node.iRack = 0
+        ' Every PLC call runs this first, so rack, slot and connection fields on the shared
+        ' PLC_Node are set again each time; the returned IP is always modLibNoDave.userIP_Adr.
+        PLC_Node.iSlot = 2 'CPU Slot
+        PLC_Node.iConnessione = 122
+        PLC_Node.sConnessione = "/S7OLINE"
+        '
+        CheckIdent_PLC = modLibNoDave.userIP_Adr
+        '
+    End Function
+
+    '=================================================
+    Private Function CheckTextValue(ByRef Source As System.Windows.Forms.TextBox, ByRef min As Short, ByRef sDesc As String, ByRef iValue As Object) As Boolean
+        '
+        '= A un textbox, verifica che il valore inserito sia
+        '= >= del minimo passato con il parametro 'min'
+        '= se inferiore da messaggio e ritorna 'false'
+        '
+        CheckTextValue = True 'Assume che sia OK
+        '
+        iValue = Val(Trim(Source.Text))
+        ' Val reads only the leading number, so "12abc" gives 12 and text with no number gives 0,
+        ' which fails any min above 0.
+        If iValue < min Then
+            MsgBox("Numero " & sDesc & " non corretto")
+            ' iValue is returned ByRef even when the check fails.
+            CheckTextValue = False
+            Exit Function
+        End If
+        '
+    End Function
+
+    '=====================================================
+    Private Sub mybtnReadDBByte(ByRef lNumDB As Integer, ByRef iStartAdr As Short, ByRef iElemType As Short, ByRef iNumElem As Short)
+        '
+        Dim sMessage As String
+
+        ' iData is never assigned, so it stays 0 and the first buffer byte is taken.
+        Dim iData As Short
+        '
+        On Error GoTo errReadDB_PLC
+        '
+        PLC_Node.sPLC_IP = CheckIdent_PLC()
+        '
+        Dim tBuffer(0) As Byte
+        ' One element is requested into a one-byte buffer.
+        ReadDB_PLC(PLC_Node, lNumDB, iStartAdr, 1, iElemType, tBuffer)
+        If PLC_Node.retval = 0 Then
+            ' CommStop_int changes only on success; a failed read keeps the previous value.
+            CommStop_int = tBuffer(iData)
+            '
+            StatusBar1.Text = "Lettura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
+            '
+
+        Else
+            StatusBar1.Text = "Lettura DB - Errore num " & PLC_Node.retval & " - " & PLC_Node.sMessaggio
+        End If
+        '
+fineReadDB:
+        Exit Sub
+        '
+errReadDB_PLC:
+        '
+        sMessage = "Errore num. " & Err.Number & " - Linea " & Erl() & " - " & Err.Description
+        MsgBox(sMessage, MsgBoxStyle.OkOnly + MsgBoxStyle.ApplicationModal, "Scrittura DB Byte")
+        ' Resuming at the exit label clears the error state before leaving.
+        Resume fineReadDB
+        '
+    End Sub
+
+    '=============================
+    Public Sub mybtnWriteDBBYTE(ByRef iStartAdr As Short, ByRef iElemType As Short, ByRef iValue As Short)
+        '
+        Dim sMessage As String
+        Dim sDatoAppo() As Byte
+        Dim iNumByte As Short
+
+        '
+10:     On Error GoTo errWriteDB_PLC
+        '
+20:     PLC_Node.sPLC_IP = CheckIdent_PLC()
+        '
+30:
+        '
+40:     ReDim sDatoAppo(0)
+        ' Values outside 0-255 raise an error on this conversion and end in the handler.
+        sDatoAppo(0) = iValue
+        ' This value is fixed, so callers cannot choose it.
+        iNumByte = 200
+        '
+50:     WriteDB_PLC(PLC_Node, iNumByte, iStartAdr, iElemType, sDatoAppo)
+
+
+        If PLC_Node.retval = 0 Then '= Operazione Eseguita correttamente
+60:         StatusBar1.Text = "Scrittura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
+
+        Else
+            StatusBar1.Text = "Scrittura DB - Errore num " & PLC_Node.retval & " - " & PLC_Node.sMessaggio
+        End If
+        '
+fineWriteDB:
+        Exit Sub
+        '
+errWriteDB_PLC:
+        '
+        sMessage = "Errore num. " & Err.Number & " - Linea " & Erl() & " - " & Err.Description
+        MsgBox(sMessage, MsgBoxStyle.OkOnly + MsgBoxStyle.ApplicationModal, "Scrittura DB Byte")
+        Resume fineWriteDB
+        '
+    End Sub
+
+    '
+    Private Sub fMain_FormClosing(eventSender As Object, eventArgs As FormClosingEventArgs) Handles Me.FormClosing
+        ' Cancel is read and written back unchanged, so closing is never stopped here and cleanUp
+        ' always runs.
+        Dim Cancel As Boolean = eventArgs.Cancel
+        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
+
+        '
+        '
+        Call cleanUp(PLC_Node)
+        '
+        eventArgs.Cancel = Cancel
+    End Sub
+
+    '
+    '=============================
+    Private Sub tmrReadPlc_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrReadPlc.Tick
+
+        ' The timer is stopped while reading so a slow read, or a message box shown by an error
+        ' handler, does not let further ticks start another read.
+        tmrReadPlc.Enabled = False
+
+        mybtnReadDB_Byte()
+
+        ' Reading restarts only after the current read has returned.
+        tmrReadPlc.Enabled = True
+
+    End Sub
+
+    Private Sub ImpostaColore()
+        ' Exactly one machine button turns lime, the one equal to Index_M (1-7); any other value
+        ' leaves all seven white.
+        cmdMacchina1.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 1), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        cmdMacchina2.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 2), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        cmdMacchina3.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 3), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        cmdMacchina4.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 4), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        cmdMacchina5.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 5), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        cmdMacchina6.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 6), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        cmdMacchina7.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 7), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+
+        ' Page buttons light up for Index_T in steps of 3 (0, 3, ... 27), matching the values set
+        ' by the page handlers.
+        Button1.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 0), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button2.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 3), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button3.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 6), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button4.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 9), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button5.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 12), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button6.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 15), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button7.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 18), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button8.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 21), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button9.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 24), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button10.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 27), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+
+        ' Only 0 and 1 change the stop button; any other value leaves its colour and text as they
+        ' were.
+        Select Case (CommStop(Index_M))
+            Case 0  'imposta bottoni in modo manuale
+                stopMacchina.BackColor = Color.Lime
+                stopMacchina.Text = " STOP MACCHINA "
+                Exit Select
+            Case 1 'imposta bottoni in modo manuale
+                stopMacchina.BackColor = Color.Red
+                stopMacchina.Text = " START MACCHINA "
+                Exit Select
+        End Select
+
+    End Sub
+
+    ''' <summary>
+    ''' Page button n sets Index_T to 3*(n-1) and shows rows Index_T+1 to Index_T+3.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Index_T = 0
+        ' Numbers below 10 get a leading space to line up with two-digit ones: Index_T 6 gives "
+        ' 7", " 8", " 9"; Index_T 9 gives "10", "11", "12".
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Index_T = 3
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Index_T = 6
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Index_T = 9
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Index_T = 12
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        Index_T = 15
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Index_T = 18
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        Index_T = 21
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Index_T = 24
+        TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
+        TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
+        TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
+        ImpostaColore()
+    End Sub
+
+
+    '
+End Class
