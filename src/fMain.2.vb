@@ -427,7 +427,7 @@ Partial Friend Class fMain
 		
 		' Flips ackError between 0 and 1; any other value becomes 0.
 		ackError = VB.IIf(ackError = 0, 1, 0)
-		
+		mybtnWriteDBBYTE(32, 2, ackError)
 	End Sub
 	Private Sub stopMacchina_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles stopMacchina.Click
 		
@@ -748,7 +748,7 @@ Partial Friend Class fMain
 		mybtnConnessionePLC()
         ' The decode below assumes this read leaves the current PLC word in CommStop_int. The
         ' pulse logic then starts from the PLC's bits instead of all zeros.
-        mybtnReadDBByte(200, 30, 2, 2)
+        mybtnReadDBByte(userDB_Write, 30, 2, 2)
         CommIntTMP = CommStop_int
         ' dCount runs from 8 to 15 but is only used as dCount - 8, filling CommStop(0..7) lowest
         ' bit first. A word of 10 gives CommStop(1) = 1 and CommStop(3) = 1. Bits above 7 are
@@ -766,7 +766,7 @@ Partial Friend Class fMain
 		
 	End Sub
 	Public Sub mnuAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAbout.Click
-		
+		MsgBox(My.Application.Info.Title & " " & My.Application.Info.Version.ToString(), MsgBoxStyle.Information, "About")
 	End Sub
 	
 End Class

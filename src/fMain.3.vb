@@ -79,7 +79,7 @@ Partial Friend Class fMain
             cleanUp(PLC_Node)
             ' The same menu item is a toggle: an open connection (dConn > 0) is closed instead of
             ' being opened again.
-            StatusBar1.Text = "Disconnessione eseguita " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
+            ToolStripStatusLabel1.Text = "Disconnessione eseguita " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
             '
         Else
             '
@@ -87,10 +87,10 @@ Partial Friend Class fMain
             ' A negative return from initHardware means the hardware did not start, so initPlcConn
             ' runs only after a successful init.
             If iRetValue < 0 Then
-                StatusBar1.Text = "Errore Init hardware " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
+                ToolStripStatusLabel1.Text = "Errore Init hardware " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
             Else
                 initPlcConn(PLC_Node)
-                StatusBar1.Text = "Operazione eseguita " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
+                ToolStripStatusLabel1.Text = "Operazione eseguita " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
             End If
         End If
         '
@@ -128,9 +128,9 @@ Partial Friend Class fMain
 
         '
         If PLC_Node.retval = 0 Then '= Operazione Eseguita correttamente
-60:         StatusBar1.Text = "Scrittura MERKER - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
+60:         ToolStripStatusLabel1.Text = "Scrittura MERKER - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
         Else
-            StatusBar1.Text = "Scrittura MERKER - Errore num  in " & PLC_Node.lUsedTime & " msec"
+            ToolStripStatusLabel1.Text = "Scrittura MERKER - Errore num  in " & PLC_Node.lUsedTime & " msec"
         End If
         '
 fineWriteMerker:
@@ -207,11 +207,11 @@ errWriteMerker_PLC:
             ' CommStop_int changes only on success; a failed read keeps the previous value.
             CommStop_int = tBuffer(iData)
             '
-            StatusBar1.Text = "Lettura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
+            ToolStripStatusLabel1.Text = "Lettura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
             '
 
         Else
-            StatusBar1.Text = "Lettura DB - Errore num " & PLC_Node.retval & " - " & PLC_Node.sMessaggio
+            ToolStripStatusLabel1.Text = "Lettura DB - Errore num " & PLC_Node.retval & " - " & PLC_Node.sMessaggio
         End If
         '
 fineReadDB:
@@ -243,17 +243,16 @@ errReadDB_PLC:
 40:     ReDim sDatoAppo(0)
         ' Values outside 0-255 raise an error on this conversion and end in the handler.
         sDatoAppo(0) = iValue
-        ' This value is fixed, so callers cannot choose it.
-        iNumByte = 200
+        iNumByte = userDB_Write
         '
 50:     WriteDB_PLC(PLC_Node, iNumByte, iStartAdr, iElemType, sDatoAppo)
 
 
         If PLC_Node.retval = 0 Then '= Operazione Eseguita correttamente
-60:         StatusBar1.Text = "Scrittura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
+60:         ToolStripStatusLabel1.Text = "Scrittura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
 
         Else
-            StatusBar1.Text = "Scrittura DB - Errore num " & PLC_Node.retval & " - " & PLC_Node.sMessaggio
+            ToolStripStatusLabel1.Text = "Scrittura DB - Errore num " & PLC_Node.retval & " - " & PLC_Node.sMessaggio
         End If
         '
 fineWriteDB:

@@ -248,7 +248,7 @@ ERR_SECTION:
         MsgBox("Avvio PLC - Eseguito " & PLC_Node.sMessaggio)
     End Sub
     Private Sub btnStopPLC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStopPLC.Click
-        startPLC(PLC_Node)
+        stopPLC(PLC_Node)
         MsgBox("Stop PLC - Eseguito " & PLC_Node.sMessaggio)
     End Sub
     Private Sub btnWriteDBBYTE_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnWriteDBBYTE.Click
