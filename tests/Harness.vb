@@ -105,6 +105,14 @@ Public MustInherit Class HmiTest
         Return main
     End Function
 
+    ''' <summary>Sets line n (1-8) of the settings file.</summary>
+    Protected Sub Setting(ByVal n As Integer, ByVal value As String)
+        Dim ini = Path.Combine(Folder, "C:", "hmi_libnodave", "libnodave.ini")
+        Dim lines = File.ReadAllLines(ini)
+        lines(n - 1) = value
+        File.WriteAllLines(ini, lines)
+    End Sub
+
     ''' <summary>A memory area of the PLC stand-in at 127.0.0.1: DB40, DB200, M.</summary>
     Protected Property Area(ByVal name As String) As Byte()
         Get
@@ -123,10 +131,14 @@ Public MustInherit Class HmiTest
         End Get
         Set(ByVal value As Short)
             Dim data = Area(name)
-            data(pos) = CByte((value >> 8) And &HFF)
-            data(pos + 1) = CByte(value And &HFF)
+            PutInt(data, pos, value)
             Area(name) = data
         End Set
     End Property
+
+    Protected Shared Sub PutInt(ByVal data As Byte(), ByVal pos As Integer, ByVal value As Integer)
+        data(pos) = CByte((value >> 8) And &HFF)
+        data(pos + 1) = CByte(value And &HFF)
+    End Sub
 
 End Class
