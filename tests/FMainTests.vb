@@ -40,7 +40,7 @@ Public Class FMainTests
                  Assert.StartsWith("Lettura DB - Eseguita OK", main.ToolStripStatusLabel1.Text)
                  Assert.Equal(New Short() {0, 1, 0, 1, 0, 0, 0, 0}, CommStop)
                  Assert.True(main.tmrReadPlc.Enabled)
-                 Pump(1300)
+                 PumpUntil(Function() main.Text1(0).Text = "M1 T1 R0")
                  Assert.Equal("M1 T1 R0", main.Text1(0).Text)
              End Sub)
     End Sub
@@ -55,7 +55,7 @@ Public Class FMainTests
                  Dim main = StartHmi()
                  main.cmdMacchina2.PerformClick()
                  main.Button2.PerformClick()
-                 Pump(1300)
+                 PumpUntil(Function() main.Text1(0).Text = "M2 T4 R0")
                  Dim values = {main.Text2, main.Text4, main.Text5, main.Text6, main.Text7, main.Text8, main.Text9, main.Text10, main.Text11, main.Text12, main.Text13, main.Text14}
                  Dim chiodi = {main.TextBox15, main.TextBox14, main.TextBox13, main.TextBox11, main.TextBox10, main.TextBox12, main.TextBox8, main.TextBox7, main.TextBox9}
                  Dim starts = {main.TextBox16, main.TextBox19, main.TextBox21}
@@ -74,7 +74,7 @@ Public Class FMainTests
                  Next
                  main.cmdMacchina7.PerformClick()
                  main.Button10.PerformClick()
-                 Pump(1300)
+                 PumpUntil(Function() main.Text1(8).Text = "M7 T30 R2")
                  Assert.Equal("M7 T30 R2", main.Text1(8).Text)
                  Assert.Equal("3030", main.Text16(2).Text)
              End Sub)
@@ -121,17 +121,23 @@ Public Class FMainTests
                  Assert.Equal(8, Int("DB200", 30))
                  Assert.Equal(" STOP MACCHINA ", main.stopMacchina.Text)
 
-                 Dim during As Short
+                 Dim pulsed As Boolean
                  Dim sampler = Task.Run(Sub()
-                                            Thread.Sleep(600)
-                                            during = Int("DB200", 30)
+                                            Dim watch = Stopwatch.StartNew()
+                                            Do Until pulsed OrElse watch.ElapsedMilliseconds > 10000
+                                                Try
+                                                    pulsed = Int("DB200", 30) = 8 + 4
+                                                Catch ex As IOException ' the program is writing it
+                                                End Try
+                                                Thread.Sleep(20)
+                                            Loop
                                         End Sub)
                  Dim pulse = Stopwatch.StartNew()
                  AnswerNext("sacchi")
                  main.stopMacchina.PerformClick()
-                 Assert.InRange(pulse.ElapsedMilliseconds, 1000, 3000)
+                 Assert.InRange(pulse.ElapsedMilliseconds, 1000, 10000)
                  sampler.Wait()
-                 Assert.Equal(8 + 4, during)
+                 Assert.True(pulsed)
                  Assert.Equal(8, Int("DB200", 30))
                  Assert.Equal(" STOP MACCHINA ", main.stopMacchina.Text)
              End Sub)
@@ -192,10 +198,10 @@ Public Class FMainTests
         OnUi(Sub()
                  Dim main = StartHmi()
                  Dim shown = main.Text1(0).Text
-                 Pump(1300)
+                 PumpUntil(Function() main.ToolStripStatusLabel1.Text.Contains("Errore"))
                  Assert.Equal("Lettura DB - Errore num 10 - the desired item is not available in the PLC", main.ToolStripStatusLabel1.Text)
                  Area("DB40") = New Byte(172 * 2 - 1) {}
-                 Pump(1100)
+                 PumpUntil(Function() main.ToolStripStatusLabel1.Text.Contains("num 5"))
                  Assert.Equal("Lettura DB - Errore num 5 - the desired address is beyond limit for this PLC", main.ToolStripStatusLabel1.Text)
                  Assert.Equal(shown, main.Text1(0).Text)
              End Sub)

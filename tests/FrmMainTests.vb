@@ -187,7 +187,7 @@ Public Class FrmMainTests
                  window.Button2.PerformClick()
              End Sub)
         Assert.Equal({"127.0.0.1", "40", "200", "capoturno", "1386", "788", "sacchi", "1"}, File.ReadAllLines(ini))
-        Dispose()
+        CloseHmi()
         OnUi(Sub()
                  Dim main = StartHmi()
                  AnswerNext("capoturno")

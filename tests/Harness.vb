@@ -39,7 +39,8 @@ Public MustInherit Class HmiTest
         ackError = 0
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    ''' <summary>Closes the program's windows and drops their default instances.</summary>
+    Protected Shared Sub CloseHmi()
         OnUi(Sub()
                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                      f.Close()
@@ -47,6 +48,12 @@ Public MustInherit Class HmiTest
                  hmi2017_0099vb.My.MyProject.Forms.frmMain = Nothing
                  hmi2017_0099vb.My.MyProject.Forms.fMain = Nothing
              End Sub)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseHmi()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Directory.Delete(Folder, True)
     End Sub
 
     ''' <summary>Runs body on the UI thread and rethrows what it threw.</summary>
@@ -74,6 +81,15 @@ Public MustInherit Class HmiTest
             Application.DoEvents()
             Thread.Sleep(10)
         Loop While Date.Now < until
+    End Sub
+
+    ''' <summary>Handles the window's messages and timers until done, for 5 seconds at most.</summary>
+    Protected Shared Sub PumpUntil(ByVal done As Func(Of Boolean))
+        Dim until As Date = Date.Now.AddSeconds(5)
+        Do While Not done() AndAlso Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
     End Sub
 
     ''' <summary>
