@@ -443,10 +443,9 @@ Partial Friend Class fMain
 		Args = "password ARRESTA MACCHINA"
 		Messaggio = "inserisci password"
 		sDefault = ""
-		' Without a configured stop password, a built-in one is used, so the comparison below
-		' always has a non-empty value to match.
+		' Without a configured stop password no stop is sent.
 		If StopPassword = vbNullString Or StopPassword = "" Then
-			StopPassword = "sacchi"
+			Exit Sub
 		End If
 		iResult = InputBox(Messaggio, Args, sDefault, -1, -1)
 		
@@ -480,11 +479,12 @@ Partial Friend Class fMain
         ' eight bits, so the other machines' bits are rewritten each time with the values they
         ' currently hold.
         mybtnWriteDBBYTE(30, 2, CommStop_int)
-        ' VB.Timer counts seconds since midnight, so userTimePlsStop is in seconds. The wait spins
+        ' VB.Timer counts seconds since midnight, so userTimePlsStop is in seconds. The time elapsed
+        ' is taken modulo a day, as the count restarts from 0 at midnight. The wait spins
         ' on the UI thread, so the form neither repaints nor handles input until the pulse ends.
         iLastTimer = VB.Timer()
         iMin = iLastTimer + userTimePlsStop
-        While VB.Timer() < iMin
+        While (VB.Timer() - iLastTimer + 86400) Mod 86400 < userTimePlsStop
         End While
         
         ' Only this machine's bit is cleared. Bits held for other machines stay as they were and

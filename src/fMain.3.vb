@@ -29,7 +29,7 @@ Partial Friend Class fMain
 		'=
 		'=======================
 		'=
-		End
+		Me.Close()
         '
 	End Sub
 
@@ -42,9 +42,8 @@ Partial Friend Class fMain
         Dim retTxt As String = ""  'default text
         Dim titleTxt As String = "password"
         Dim value As String
-        ' With no password set, a built-in default is used, so the check below always compares
-        ' against some text.
-        If modLibNoDave.userPassword Is Nothing Or modLibNoDave.userPassword Is "" Then modLibNoDave.userPassword = "operatore"
+        ' With no password set the window stays closed and reading goes on.
+        If modLibNoDave.userPassword Is Nothing Or modLibNoDave.userPassword Is "" Then tmrReadPlc.Enabled = True : Exit Sub
         value = InputBox(promptTxt, titleTxt, retTxt)
 
         ' A cancelled prompt returns an empty string, which is replaced by the default text before

@@ -281,7 +281,7 @@ ERR_SECTION:
         sResult = "Errore num. " & Err.Number & " - Linea " & Erl() & " - " & Err.Description
         MsgBox(sResult, MsgBoxStyle.OkOnly, "Scrittura DB Byte")
 
-        Resume Next
+        Exit Sub
 
     End Sub
 
@@ -313,7 +313,7 @@ ERR_SECTION:
         sResult = "Errore num. " & Err.Number & " - Linea " & Erl() & " - " & Err.Description
         MsgBox(sResult, MsgBoxStyle.OkOnly, "Scrittura Merker Byte")
 
-        Resume Next
+        Exit Sub
 
     End Sub
 
@@ -345,7 +345,7 @@ ERR_SECTION:
             sType = UCase(TypeName(ctrl))
 
             Select Case sType
-                Case "COMMANDBUTTON"
+                Case "COMMANDBUTTON", "BUTTON"
                     If (PLC_Node.dConn > 0) Then
                         ctrl.Enabled = True
                         If (sName = "btnConnessionePLC") Then
@@ -362,6 +362,7 @@ ERR_SECTION:
         Next
         btnConnessionePLC.Enabled = True
         cmdClose.Enabled = True
+        Button2.Enabled = True
     End Function
     Private Sub frmMain_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Cancel As Boolean = eventArgs.Cancel
@@ -371,6 +372,7 @@ ERR_SECTION:
         eventArgs.Cancel = Cancel
     End Sub
     Public Function ReadIni()
+        If Not IO.File.Exists(IO.Path.GetFullPath("C:\hmi_libnodave\libnodave.ini")) Then Exit Function
         Using MyReader As New TextFieldParser("C:\hmi_libnodave\libnodave.ini")
             Dim iIndex As Integer
             Dim currentRow As String()

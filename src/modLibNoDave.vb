@@ -35,8 +35,8 @@ Module modLibNoDave
 	Public userDB_Read As Integer
 	Public userDB_Write As Integer
 	Public userPassword As String
-	Public userWidth As Integer
-	Public userHeight As Integer
+	Public userWidth As Integer = 1386
+	Public userHeight As Integer = 788
 	Public StopPassword As String
 	Public userTimePlsStop As Double 'secondi
 

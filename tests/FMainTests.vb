@@ -43,6 +43,9 @@ Public Class FMainTests
                  PumpUntil(Function() main.Text1(0).Text = "M1 T1 R0")
                  Assert.Equal("M1 T1 R0", main.Text1(0).Text)
              End Sub)
+        CloseHmi()
+        File.Delete(Ini)
+        OnUi(Sub() Assert.True(StartHmi().Visible)) ' and without the settings file
     End Sub
 
     <Fact>
@@ -140,6 +143,15 @@ Public Class FMainTests
                  Assert.True(pulsed)
                  Assert.Equal(8, Int("DB200", 30))
                  Assert.Equal(" STOP MACCHINA ", main.stopMacchina.Text)
+
+                 StopPassword = Nothing ' none in the settings: no prompt and no write
+                 Dim written = File.GetLastWriteTimeUtc(Path.Combine(Folder, "plc", "127.0.0.1", "DB200"))
+                 Dialogs.Clear()
+                 AnswerNext("sacchi")
+                 main.stopMacchina.PerformClick()
+                 Pump(200)
+                 Assert.Empty(Dialogs)
+                 Assert.Equal(written, File.GetLastWriteTimeUtc(Path.Combine(Folder, "plc", "127.0.0.1", "DB200")))
              End Sub)
     End Sub
 
@@ -168,6 +180,14 @@ Public Class FMainTests
                  AnswerNext("operatore")
                  main.mnuPlcConn.PerformClick()
                  Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is frmMain)
+
+                 hmi2017_0099vb.My.MyProject.Forms.frmMain.Close()
+                 userPassword = Nothing ' none in the settings: the window stays closed
+                 AnswerNext("operatore")
+                 main.mnuPlcConn.PerformClick()
+                 Pump(200)
+                 Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is frmMain)
+                 Assert.True(main.tmrReadPlc.Enabled)
              End Sub)
     End Sub
 

@@ -36,10 +36,10 @@ Public Class FrmMainTests
         OnUi(Sub()
                  Dim window = Connected()
                  Assert.StartsWith("Operazione eseguita 0 - ok", window.lblMessaggio.Text)
+                 Assert.Equal({"Sconnetti PLC", "True"}, {window.btnConnessionePLC.Text, CStr(window.btnReadDB_Byte.Enabled)})
                  window.btnConnessionePLC.PerformClick()
                  Assert.StartsWith("Disconnessione eseguita 0", window.lblMessaggio.Text)
-                 Request(window, "40", "0", "1", window.btnReadDB_Byte)
-                 Assert.Equal("Lettura DB BYTE - Errore num -1 - PLC non connesso", window.lblMessaggio.Text)
+                 Assert.Equal({"CONNETTI PLC", "False", "True"}, {window.btnConnessionePLC.Text, CStr(window.btnReadDB_Byte.Enabled), CStr(window.Button2.Enabled)})
              End Sub)
     End Sub
 
@@ -109,6 +109,10 @@ Public Class FrmMainTests
                  window.txtValore.Text = "77"
                  Request(window, "200", "5", "1", window.btnWriteDBBYTE)
                  Assert.StartsWith("Scrittura DB - Eseguita OK", window.lblMessaggio.Text)
+                 window.txtValore.Text = "300" ' not a byte: shown, and nothing written
+                 AnswerNext()
+                 window.btnWriteDBBYTE.PerformClick()
+                 Assert.Contains("overflow", Dialogs.Last())
              End Sub)
         Assert.Equal(77, Area("DB200")(5))
     End Sub
@@ -120,6 +124,10 @@ Public Class FrmMainTests
                  window.txtValore.Text = "9"
                  Request(window, "0", "255", "1", window.btnWriteMerkerBYTE)
                  Assert.StartsWith("Scrittura MERKER - Eseguita OK", window.lblMessaggio.Text)
+                 window.txtValore.Text = "300" ' not a byte: shown, and nothing written
+                 AnswerNext()
+                 window.btnWriteMerkerBYTE.PerformClick()
+                 Assert.Contains("overflow", Dialogs.Last())
              End Sub)
         Assert.Equal(9, Area("M")(255))
     End Sub
@@ -180,7 +188,6 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub Salva_file_ini_writes_the_settings_that_the_next_start_reads()
-        Dim ini = Path.Combine(Folder, "C:", "hmi_libnodave", "libnodave.ini")
         OnUi(Sub()
                  Dim window = OpenWindow()
                  window.TextBox5.Text = "capoturno"

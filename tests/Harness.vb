@@ -10,6 +10,7 @@ Public MustInherit Class HmiTest
     Private Shared ReadOnly work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private Shared ReadOnly uiThread As Thread = StartUiThread()
     Protected Shared ReadOnly Dialogs As New List(Of String)
+    Private Shared ReadOnly Answers As New List(Of System.Windows.Forms.Timer)
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "hmi-" & Guid.NewGuid().ToString("N"))
 
     Private Shared Function StartUiThread() As Thread
@@ -39,9 +40,11 @@ Public MustInherit Class HmiTest
         ackError = 0
     End Sub
 
-    ''' <summary>Closes the program's windows and drops their default instances.</summary>
+    ''' <summary>Closes the program's windows, drops their default instances and unanswered AnswerNext.</summary>
     Protected Shared Sub CloseHmi()
         OnUi(Sub()
+                 Answers.ForEach(Sub(t) t.Dispose())
+                 Answers.Clear()
                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                      f.Close()
                  Next
@@ -98,6 +101,7 @@ Public MustInherit Class HmiTest
     ''' </summary>
     Protected Shared Sub AnswerNext(Optional ByVal reply As String = "")
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        Answers.Add(timer)
         AddHandler timer.Tick,
             Sub()
                 Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
@@ -121,9 +125,14 @@ Public MustInherit Class HmiTest
         Return main
     End Function
 
+    Protected ReadOnly Property Ini As String
+        Get
+            Return Path.Combine(Folder, "C:", "hmi_libnodave", "libnodave.ini")
+        End Get
+    End Property
+
     ''' <summary>Sets line n (1-8) of the settings file.</summary>
     Protected Sub Setting(ByVal n As Integer, ByVal value As String)
-        Dim ini = Path.Combine(Folder, "C:", "hmi_libnodave", "libnodave.ini")
         Dim lines = File.ReadAllLines(ini)
         lines(n - 1) = value
         File.WriteAllLines(ini, lines)

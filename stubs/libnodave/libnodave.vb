@@ -32,6 +32,7 @@ Public Module libnodave
     End Function
 
     Public Function openSocket(ByVal port As Integer, ByVal peer As String) As Integer
+        If String.IsNullOrEmpty(peer) Then Return 0
         Dim plc As String = Path.Combine("plc", peer)
         If Not Directory.Exists(plc) Then Return 0
         Return NewHandle(plc)
