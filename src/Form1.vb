@@ -10,9 +10,6 @@ Partial Friend Class Form1
         ' Added last, so it lies below overlapping designer controls.
         Controls.Add(Ctrl)
 
-        ' Four slots, 0 to 3, all Nothing.
-        Dim c(3) As TextBox
-
         n = 3
 
 

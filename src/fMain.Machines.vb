@@ -416,15 +416,10 @@ Partial Friend Class fMain
 	End Sub
 	
 	Private Sub Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Start.Click
-		Dim Index As Short = Start.GetIndex(eventSender)
-		
-		
 		mybtnReadDB_Byte()
 		
 	End Sub
 	Private Sub Start1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Start1.Click
-		Dim Index As Short = Start1.GetIndex(eventSender)
-		
 		' Flips ackError between 0 and 1; any other value becomes 0.
 		ackError = VB.IIf(ackError = 0, 1, 0)
 		mybtnWriteDBBYTE(32, 2, ackError)
@@ -432,32 +427,31 @@ Partial Friend Class fMain
 	Private Sub stopMacchina_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles stopMacchina.Click
 		
         
-		Dim iMin As Double
 		Dim i As Integer
-		Dim Args As String
+		Dim Titolo As String
 		Dim Messaggio As String
 		Dim sDefault As String
-		Dim iResult As String
+		Dim sResult As String
 		Dim iLastTimer As Double
         
-		Args = "password ARRESTA MACCHINA"
+		Titolo = "password ARRESTA MACCHINA"
 		Messaggio = "inserisci password"
 		sDefault = ""
 		' Without a configured stop password no stop is sent.
 		If StopPassword = vbNullString Or StopPassword = "" Then
 			Exit Sub
 		End If
-		iResult = InputBox(Messaggio, Args, sDefault, -1, -1)
+		sResult = InputBox(Messaggio, Titolo, sDefault, -1, -1)
 		
 		' InputBox returns an empty string when cancelled. Cancel and an empty entry therefore
 		' both become sDefault, which never matches the non-empty password.
-		If iResult = vbNullString Then
-			iResult = sDefault
+		If sResult = vbNullString Then
+			sResult = sDefault
 		End If
 		
 		' Leading and trailing spaces are ignored on both sides. A wrong entry returns before any
 		' bit changes or any PLC write.
-		If LTrim(RTrim(iResult)) <> LTrim(RTrim(StopPassword)) Then
+		If LTrim(RTrim(sResult)) <> LTrim(RTrim(StopPassword)) Then
 			Exit Sub
 		End If
         ' CommandStop is indexed from 0 per machine while CommStop is indexed by Index_M directly,
@@ -483,7 +477,6 @@ Partial Friend Class fMain
         ' is taken modulo a day, as the count restarts from 0 at midnight. The wait spins
         ' on the UI thread, so the form neither repaints nor handles input until the pulse ends.
         iLastTimer = VB.Timer()
-        iMin = iLastTimer + userTimePlsStop
         While (VB.Timer() - iLastTimer + 86400) Mod 86400 < userTimePlsStop
         End While
         
@@ -501,25 +494,21 @@ Partial Friend Class fMain
 	
 	Private Sub fMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
-        Dim iLeft As Integer
-		Dim iScaledHeight As Integer
 		Dim iHeight As Short
 		Dim FontSize As Single
 		Dim dCount As Short
 	    Dim CommIntTMP As Integer 
         Dim FactorScaleX As Double
 		Dim FactorScaleY As Double
-		Dim arrFontSize(5) As Object
-        Dim arrLabels(5) As Object
-        Dim dbPosX As Object
+        Dim dbPosY As Object
         Dim MyScale As System.Drawing.SizeF
 	
 		
 		'posizioni
-		Me.Width = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width) * 1)
-		Me.Height = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height) * 1)
-		Me.Left = VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width) - VB6.PixelsToTwipsX(Me.Width)) / 2)
-		Me.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height) - VB6.PixelsToTwipsY(Me.Height)) / 2)
+		Me.Width = Screen.PrimaryScreen.Bounds.Width
+		Me.Height = Screen.PrimaryScreen.Bounds.Height
+		Me.Left = (Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2
+		Me.Top = (Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2
 		
 		' stopMacchina indexes with Index_M - 1, so 0 would give index -1. Machine 1 becomes the
 		' default selection.
@@ -630,7 +619,7 @@ Partial Friend Class fMain
 		FactorScaleX = userWidth * 1.4322917 / Me.Width
 		FactorScaleY = userHeight * 1.3888889 / Me.Height
         
-        dbPosX = 3950
+        dbPosY = 3950
 
         iHeight = 450
 
@@ -639,22 +628,22 @@ Partial Friend Class fMain
         ' 7790, 8630. Text2 sits 50 below Text1, and the data boxes sit iHeight (450) below it.
         For dCount = 3 To 8
 
-            Text1(dCount).Top = VB6.TwipsToPixelsY(dbPosX)
-            Text2(dCount).Top = VB6.TwipsToPixelsY(dbPosX + 50)
-            Text4(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text5(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text6(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text7(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text8(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text9(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text10(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text11(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text12(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text13(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
-            Text14(dCount).Top = VB6.TwipsToPixelsY(dbPosX + iHeight)
+            Text1(dCount).Top = VB6.TwipsToPixelsY(dbPosY)
+            Text2(dCount).Top = VB6.TwipsToPixelsY(dbPosY + 50)
+            Text4(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text5(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text6(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text7(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text8(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text9(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text10(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text11(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text12(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text13(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
+            Text14(dCount).Top = VB6.TwipsToPixelsY(dbPosY + iHeight)
             
 
-            dbPosX = IIf(dCount = 5, dbPosX + 840 + 480, dbPosX + 840)
+            dbPosY = IIf(dCount = 5, dbPosY + 840 + 480, dbPosY + 840)
         Next
         
 		' Control.Scale moves and resizes the controls but leaves font sizes alone, so fonts are
@@ -662,9 +651,6 @@ Partial Friend Class fMain
 		MyScale = New System.Drawing.SizeF(CSng(FactorScaleX), CSng(FactorScaleY))
 		Me.Scale(MyScale)
         
-		iLeft = Me.Width * FactorScaleX
-		iScaledHeight = Me.Height * FactorScaleY
-		
 		For dCount = 0 To 8
             
 			If dCount = 0 Then

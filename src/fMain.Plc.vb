@@ -190,9 +190,6 @@ errWriteMerker_PLC:
     Private Sub mybtnReadDBByte(ByRef lNumDB As Integer, ByRef iStartAdr As Short, ByRef iElemType As Short, ByRef iNumElem As Short)
         '
         Dim sMessage As String
-
-        ' iData is never assigned, so it stays 0 and the first buffer byte is taken.
-        Dim iData As Short
         '
         On Error GoTo errReadDB_PLC
         '
@@ -203,7 +200,7 @@ errWriteMerker_PLC:
         ReadDB_PLC(PLC_Node, lNumDB, iStartAdr, 1, iElemType, tBuffer)
         If PLC_Node.retval = 0 Then
             ' CommStop_int changes only on success; a failed read keeps the previous value.
-            CommStop_int = tBuffer(iData)
+            CommStop_int = tBuffer(0)
             '
             ToolStripStatusLabel1.Text = "Lettura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
             '
@@ -229,7 +226,7 @@ errReadDB_PLC:
         '
         Dim sMessage As String
         Dim sDatoAppo() As Byte
-        Dim iNumByte As Short
+        Dim iNumDB As Short
 
         '
 10:     On Error GoTo errWriteDB_PLC
@@ -241,9 +238,9 @@ errReadDB_PLC:
 40:     ReDim sDatoAppo(0)
         ' Values outside 0-255 raise an error on this conversion and end in the handler.
         sDatoAppo(0) = iValue
-        iNumByte = userDB_Write
+        iNumDB = userDB_Write
         '
-50:     WriteDB_PLC(PLC_Node, iNumByte, iStartAdr, iElemType, sDatoAppo)
+50:     WriteDB_PLC(PLC_Node, iNumDB, iStartAdr, iElemType, sDatoAppo)
 
 
         If PLC_Node.retval = 0 Then '= Operazione Eseguita correttamente
@@ -266,16 +263,7 @@ errWriteDB_PLC:
 
     '
     Private Sub fMain_FormClosing(eventSender As Object, eventArgs As FormClosingEventArgs) Handles Me.FormClosing
-        ' Cancel is read and written back unchanged, so closing is never stopped here and cleanUp
-        ' always runs.
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-
-        '
-        '
         Call cleanUp(PLC_Node)
-        '
-        eventArgs.Cancel = Cancel
     End Sub
 
     '
@@ -296,26 +284,26 @@ errWriteDB_PLC:
     Private Sub ImpostaColore()
         ' Exactly one machine button turns lime, the one equal to Index_M (1-7); any other value
         ' leaves all seven white.
-        cmdMacchina1.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 1), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        cmdMacchina2.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 2), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        cmdMacchina3.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 3), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        cmdMacchina4.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 4), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        cmdMacchina5.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 5), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        cmdMacchina6.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 6), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        cmdMacchina7.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_M = 7), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        cmdMacchina1.BackColor = If(Index_M = 1, Color.Lime, Color.White)
+        cmdMacchina2.BackColor = If(Index_M = 2, Color.Lime, Color.White)
+        cmdMacchina3.BackColor = If(Index_M = 3, Color.Lime, Color.White)
+        cmdMacchina4.BackColor = If(Index_M = 4, Color.Lime, Color.White)
+        cmdMacchina5.BackColor = If(Index_M = 5, Color.Lime, Color.White)
+        cmdMacchina6.BackColor = If(Index_M = 6, Color.Lime, Color.White)
+        cmdMacchina7.BackColor = If(Index_M = 7, Color.Lime, Color.White)
 
         ' Page buttons light up for Index_T in steps of 3 (0, 3, ... 27), matching the values set
         ' by the page handlers.
-        Button1.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 0), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button2.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 3), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button3.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 6), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button4.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 9), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button5.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 12), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button6.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 15), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button7.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 18), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button8.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 21), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button9.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 24), System.Drawing.Color.Lime, System.Drawing.Color.White)))
-        Button10.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(If((Index_T = 27), System.Drawing.Color.Lime, System.Drawing.Color.White)))
+        Button1.BackColor = If(Index_T = 0, Color.Lime, Color.White)
+        Button2.BackColor = If(Index_T = 3, Color.Lime, Color.White)
+        Button3.BackColor = If(Index_T = 6, Color.Lime, Color.White)
+        Button4.BackColor = If(Index_T = 9, Color.Lime, Color.White)
+        Button5.BackColor = If(Index_T = 12, Color.Lime, Color.White)
+        Button6.BackColor = If(Index_T = 15, Color.Lime, Color.White)
+        Button7.BackColor = If(Index_T = 18, Color.Lime, Color.White)
+        Button8.BackColor = If(Index_T = 21, Color.Lime, Color.White)
+        Button9.BackColor = If(Index_T = 24, Color.Lime, Color.White)
+        Button10.BackColor = If(Index_T = 27, Color.Lime, Color.White)
 
         ' Only 0 and 1 change the stop button; any other value leaves its colour and text as they
         ' were.
@@ -323,11 +311,9 @@ errWriteDB_PLC:
             Case 0  'imposta bottoni in modo manuale
                 stopMacchina.BackColor = Color.Lime
                 stopMacchina.Text = " STOP MACCHINA "
-                Exit Select
             Case 1 'imposta bottoni in modo manuale
                 stopMacchina.BackColor = Color.Red
                 stopMacchina.Text = " START MACCHINA "
-                Exit Select
         End Select
 
     End Sub

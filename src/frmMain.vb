@@ -81,14 +81,10 @@ Friend Class frmMain
         End If
     End Sub
     Private Function CheckIdent_PLC() As String
-        Dim sTmp As String
-
         'imposta i parametri di default
-        sTmp = Trim(txtPortaSeriale.Text)
-        PLC_Node.sPortaSeriale = sTmp
+        PLC_Node.sPortaSeriale = Trim(txtPortaSeriale.Text)
 
-        sTmp = Trim(txtBaudRate.Text)
-        PLC_Node.sBaudRate = sTmp
+        PLC_Node.sBaudRate = Trim(txtBaudRate.Text)
 
         Dim iTmp As Short
         iTmp = Val(Trim(txtNodoMPI.Text))
@@ -128,12 +124,9 @@ Friend Class frmMain
         End Select
         PLC_Node.iConnessione = iTmp
 
-        sTmp = Trim(txtS7Connection.Text)
-        PLC_Node.sConnessione = sTmp
+        PLC_Node.sConnessione = Trim(txtS7Connection.Text)
 
-        sTmp = Trim(txtIPaddress.Text)
-
-        Return sTmp
+        Return Trim(txtIPaddress.Text)
     End Function
 
     Private Function CheckTextValue(ByRef Source As TextBox, ByRef min As Short, ByRef sDesc As String, ByRef iValue As Object) As Boolean
@@ -255,7 +248,6 @@ ERR_SECTION:
         On Error GoTo ERR_SECTION
         Dim sResult As String
         Dim iStart As Short
-        Dim iIdx As Short
         Dim iNumDB As Integer
         Dim iValue As Short
 
@@ -289,7 +281,6 @@ ERR_SECTION:
         On Error GoTo ERR_SECTION
         Dim sResult As String
         Dim iStart As Short
-        Dim iIdx As Short
         Dim iValue As Short
 
         PLC_Node.sPLC_IP = CheckIdent_PLC()  'ricarica parametri che sono stati modificati
@@ -365,11 +356,7 @@ ERR_SECTION:
         Button2.Enabled = True
     End Function
     Private Sub frmMain_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-
         cleanUp(PLC_Node)
-        eventArgs.Cancel = Cancel
     End Sub
     Public Function ReadIni()
         If Not IO.File.Exists(IO.Path.GetFullPath("C:\hmi_libnodave\libnodave.ini")) Then Exit Function
@@ -431,7 +418,6 @@ ERR_SECTION:
         Finally
             If writer IsNot Nothing Then writer.Close()
         End Try
-        If writer IsNot Nothing Then writer.Close()
     End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
