@@ -7,7 +7,6 @@ Partial Friend Class Form1
 
         Dim Ctrl As Control = New Button()
         Ctrl.Name = "CmdTurno"
-        ' Added last, so it lies below overlapping designer controls.
         Controls.Add(Ctrl)
 
         n = 3

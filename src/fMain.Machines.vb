@@ -15,8 +15,6 @@ Partial Friend Class fMain
 		' Index_M selects the machine whose bit stopMacchina pulses.
 		Index_M = 1
 
-		' Every machine handler sets the same visibility flags, so the result does not depend on
-		' which machine was shown before.
 		For dCount = 0 To 8
 			Text7(dCount).Visible = False
 			Text8(dCount).Visible = False
@@ -24,8 +22,6 @@ Partial Friend Class fMain
 			Text10(dCount).Visible = False
 			Text11(dCount).Visible = False
 			Label10(dCount).Visible = False
-			' Label11 may still carry the text set by machine 6 or 7. It is hidden here, so that
-			' text never shows.
 			Label11(dCount).Visible = False
 			Label12(dCount).Visible = False
 			Label13(dCount).Visible = False
@@ -420,7 +416,6 @@ Partial Friend Class fMain
 		
 	End Sub
 	Private Sub Start1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Start1.Click
-		' Flips ackError between 0 and 1; any other value becomes 0.
 		ackError = VB.IIf(ackError = 0, 1, 0)
 		mybtnWriteDBBYTE(32, 2, ackError)
 	End Sub
@@ -443,25 +438,15 @@ Partial Friend Class fMain
 		End If
 		sResult = InputBox(Messaggio, Titolo, sDefault, -1, -1)
 		
-		' InputBox returns an empty string when cancelled. Cancel and an empty entry therefore
-		' both become sDefault, which never matches the non-empty password.
 		If sResult = vbNullString Then
 			sResult = sDefault
 		End If
 		
-		' Leading and trailing spaces are ignored on both sides. A wrong entry returns before any
-		' bit changes or any PLC write.
 		If LTrim(RTrim(sResult)) <> LTrim(RTrim(StopPassword)) Then
 			Exit Sub
 		End If
-        ' CommandStop is indexed from 0 per machine while CommStop is indexed by Index_M directly,
-        ' so machine 1 drives bit 1. In the shown code, bit 0 is set only by the read at load.
-        ' Each accepted password flips CommandStop between 0 and 1, and any other value becomes 0.
         CommandStop(Index_M - 1) = VB.IIf(CommandStop(Index_M - 1) = 0, 1, 0)
         CommStop(Index_M) = 1
-        ' Rebuild the byte from CommStop(0..7), with bit i weighted 2^i. With CommStop(1) and
-        ' CommStop(3) set, the value is 2 + 8 = 10. Eight 0/1 entries keep the result within
-        ' 0..255.
         CommStop_int = 0
         For i = 0 To 7
             CommStop_int = CommStop_int + (CommStop(i) * (2 ^ i))
@@ -480,8 +465,6 @@ Partial Friend Class fMain
         While (VB.Timer() - iLastTimer + 86400) Mod 86400 < userTimePlsStop
         End While
         
-        ' Only this machine's bit is cleared. Bits held for other machines stay as they were and
-        ' are written back unchanged.
         CommStop(Index_M) = 0
         CommStop_int = 0
         For i = 0 To 7
@@ -510,14 +493,10 @@ Partial Friend Class fMain
 		Me.Left = (Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2
 		Me.Top = (Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2
 		
-		' stopMacchina indexes with Index_M - 1, so 0 would give index -1. Machine 1 becomes the
-		' default selection.
 		If Index_M = 0 Then
 			Index_M = 1
 		End If
 		
-		' One-digit numbers get a leading space so they line up with two-digit ones. Index_T = 7
-		' gives " 8", " 9" and "10".
 		TextBox1.Text = VB.IIf((Index_T + 1) >= 10, CStr(Index_T + 1), " " & CStr(Index_T + 1))
 		TextBox2.Text = VB.IIf((Index_T + 2) >= 10, CStr(Index_T + 2), " " & CStr(Index_T + 2))
 		TextBox3.Text = VB.IIf((Index_T + 3) >= 10, CStr(Index_T + 3), " " & CStr(Index_T + 3))
@@ -624,8 +603,6 @@ Partial Friend Class fMain
         iHeight = 450
 
         ' Rows 3 to 8 are placed in twips before Me.Scale, so the scale applies to them as well.
-        ' Rows are 840 apart, with an extra 480 after row 5: tops are 3950, 4790, 5630, then 6950,
-        ' 7790, 8630. Text2 sits 50 below Text1, and the data boxes sit iHeight (450) below it.
         For dCount = 3 To 8
 
             Text1(dCount).Top = VB6.TwipsToPixelsY(dbPosY)
@@ -654,9 +631,6 @@ Partial Friend Class fMain
 		For dCount = 0 To 8
             
 			If dCount = 0 Then
-                ' Font size follows userWidth relative to the form width. Equal widths give 10
-                ' points, or 15 for Label3 and Label5. A userWidth of 0 gives a size of 0, which
-                ' the Font constructor rejects with an exception.
                 FontSize = (userWidth * 10) / Me.Width
                 TextBox15.Font = New System.Drawing.Font(TextBox15.Font.Name, FontSize, _Text2_0.Font.Style)
                 Label31.Font = New System.Drawing.Font(Label31.Font.Name, FontSize, _Text2_0.Font.Style)
@@ -707,8 +681,6 @@ Partial Friend Class fMain
             Text12(dCount).Font = New System.Drawing.Font(Text12(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
             Text13(dCount).Font = New System.Drawing.Font(Text13(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
             Text14(dCount).Font = New System.Drawing.Font(Text14(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
-            ' Label4 keeps the style of _Label4_0; every other control takes the style of
-            ' _Text2_0.
             Label4(dCount).Font = New System.Drawing.Font(Label4(dCount).Font.Name, FontSize, _Label4_0.Font.Style)
             Label6(dCount).Font = New System.Drawing.Font(Label6(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
             Label8(dCount).Font = New System.Drawing.Font(Label8(dCount).Font.Name, FontSize, _Text2_0.Font.Style)
@@ -736,9 +708,6 @@ Partial Friend Class fMain
         ' pulse logic then starts from the PLC's bits instead of all zeros.
         mybtnReadDBByte(userDB_Write, 30, 2, 2)
         CommIntTMP = CommStop_int
-        ' dCount runs from 8 to 15 but is only used as dCount - 8, filling CommStop(0..7) lowest
-        ' bit first. A word of 10 gives CommStop(1) = 1 and CommStop(3) = 1. Bits above 7 are
-        ' dropped.
         For dCount = 8 To 15
             CommStop(dCount - 8) = CommIntTMP Mod 2
             CommIntTMP = CommIntTMP \ 2

@@ -7,8 +7,6 @@ Partial Friend Class fMain
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Index_T = 0
-        ' Numbers below 10 get a leading space to line up with two-digit ones: Index_T 6 gives "
-        ' 7", " 8", " 9"; Index_T 9 gives "10", "11", "12".
         TextBox1.Text = VB.IIf(Index_T + 1 >= 10, Index_T + 1, " " & Index_T + 1)
         TextBox2.Text = VB.IIf(Index_T + 2 >= 10, Index_T + 2, " " & Index_T + 2)
         TextBox3.Text = VB.IIf(Index_T + 3 >= 10, Index_T + 3, " " & Index_T + 3)
@@ -83,8 +81,6 @@ Partial Friend Class fMain
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Index_T = 27
-        ' Boxes show the three positions after Index_T: here 28, 29 and 30, so the leading-space
-        ' padding never applies.
         TextBox1.Text = IIf((Index_T + 1) >= 10, CStr(Index_T + 1), " " + CStr(Index_T + 1))
         TextBox2.Text = IIf((Index_T + 2) >= 10, CStr(Index_T + 2), " " + CStr(Index_T + 2))
         TextBox3.Text = IIf((Index_T + 3) >= 10, CStr(Index_T + 3), " " + CStr(Index_T + 3))

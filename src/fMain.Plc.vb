@@ -45,8 +45,6 @@ Partial Friend Class fMain
         If modLibNoDave.userPassword Is Nothing Or modLibNoDave.userPassword Is "" Then tmrReadPlc.Enabled = True : Exit Sub
         value = InputBox(promptTxt, titleTxt, retTxt)
 
-        ' A cancelled prompt returns an empty string, which is replaced by the default text before
-        ' the comparison.
         If value Is "" Then value = retTxt 'input was canceled
         'controllo correttezza;
         If Not (LTrim(RTrim(value)) = LTrim(RTrim(modLibNoDave.userPassword))) Then
@@ -82,8 +80,6 @@ Partial Friend Class fMain
         Else
             '
             iRetValue = initHardware(PLC_Node)
-            ' A negative return from initHardware means the hardware did not start, so initPlcConn
-            ' runs only after a successful init.
             If iRetValue < 0 Then
                 ToolStripStatusLabel1.Text = "Errore Init hardware " & PLC_Node.retval & " - " & PLC_Node.sMessaggio & " in " & PLC_Node.lUsedTime & " msec"
             Else
@@ -109,17 +105,12 @@ Partial Friend Class fMain
 20:     PLC_Node.sPLC_IP = CheckIdent_PLC()
         '
         iStartAdr = 61 'Mw_Comm_Way
-        ' CommStop_int is set only by a successful DB read, so this writes the last value read
-        ' back to marker byte 61.
         iCommand = CommStop_int  'Caricato in precendete funzione
         '
 30:     If iStartAdr < 0 Then Exit Sub '= Esce senza errore
-        ' Negative values leave without writing and without touching the status bar.
         If iCommand < 0 Then Exit Sub '= Esce senza errore
         '
 40:     ReDim sDatoAppo(0)
-        ' Short to Byte is range-checked, so a value above 255 raises an error and goes to the
-        ' handler instead of being written.
         sDatoAppo(0) = iCommand
         '
 50:     WriteMerker_PLC(PLC_Node, iStartAdr, 1, sDatoAppo)
@@ -132,8 +123,6 @@ Partial Friend Class fMain
         End If
         '
 fineWriteMerker:
-        ' Keeps the normal path out of the handler; the handler reports Erl, the last numbered
-        ' label (10-60) reached.
         Exit Sub
         '
 errWriteMerker_PLC:
@@ -155,8 +144,6 @@ errWriteMerker_PLC:
         '= e inizializza varibili di connessione
         '
         PLC_Node.iRack = 0
-        ' Every PLC call runs this first, so rack, slot and connection fields on the shared
-        ' PLC_Node are set again each time; the returned IP is always modLibNoDave.userIP_Adr.
         PLC_Node.iSlot = 2 'CPU Slot
         PLC_Node.iConnessione = 122
         PLC_Node.sConnessione = "/S7OLINE"
@@ -175,11 +162,8 @@ errWriteMerker_PLC:
         CheckTextValue = True 'Assume che sia OK
         '
         iValue = Val(Trim(Source.Text))
-        ' Val reads only the leading number, so "12abc" gives 12 and text with no number gives 0,
-        ' which fails any min above 0.
         If iValue < min Then
             MsgBox("Numero " & sDesc & " non corretto")
-            ' iValue is returned ByRef even when the check fails.
             CheckTextValue = False
             Exit Function
         End If
@@ -196,10 +180,8 @@ errWriteMerker_PLC:
         PLC_Node.sPLC_IP = CheckIdent_PLC()
         '
         Dim tBuffer(0) As Byte
-        ' One element is requested into a one-byte buffer.
         ReadDB_PLC(PLC_Node, lNumDB, iStartAdr, 1, iElemType, tBuffer)
         If PLC_Node.retval = 0 Then
-            ' CommStop_int changes only on success; a failed read keeps the previous value.
             CommStop_int = tBuffer(0)
             '
             ToolStripStatusLabel1.Text = "Lettura DB - Eseguita OK  in " & PLC_Node.lUsedTime & " msec"
@@ -216,7 +198,6 @@ errReadDB_PLC:
         '
         sMessage = "Errore num. " & Err.Number & " - Linea " & Erl() & " - " & Err.Description
         MsgBox(sMessage, MsgBoxStyle.OkOnly + MsgBoxStyle.ApplicationModal, "Scrittura DB Byte")
-        ' Resuming at the exit label clears the error state before leaving.
         Resume fineReadDB
         '
     End Sub
@@ -236,7 +217,6 @@ errReadDB_PLC:
 30:
         '
 40:     ReDim sDatoAppo(0)
-        ' Values outside 0-255 raise an error on this conversion and end in the handler.
         sDatoAppo(0) = iValue
         iNumDB = userDB_Write
         '
@@ -276,14 +256,11 @@ errWriteDB_PLC:
 
         mybtnReadDB_Byte()
 
-        ' Reading restarts only after the current read has returned.
         tmrReadPlc.Enabled = True
 
     End Sub
 
     Private Sub ImpostaColore()
-        ' Exactly one machine button turns lime, the one equal to Index_M (1-7); any other value
-        ' leaves all seven white.
         cmdMacchina1.BackColor = If(Index_M = 1, Color.Lime, Color.White)
         cmdMacchina2.BackColor = If(Index_M = 2, Color.Lime, Color.White)
         cmdMacchina3.BackColor = If(Index_M = 3, Color.Lime, Color.White)
@@ -292,8 +269,6 @@ errWriteDB_PLC:
         cmdMacchina6.BackColor = If(Index_M = 6, Color.Lime, Color.White)
         cmdMacchina7.BackColor = If(Index_M = 7, Color.Lime, Color.White)
 
-        ' Page buttons light up for Index_T in steps of 3 (0, 3, ... 27), matching the values set
-        ' by the page handlers.
         Button1.BackColor = If(Index_T = 0, Color.Lime, Color.White)
         Button2.BackColor = If(Index_T = 3, Color.Lime, Color.White)
         Button3.BackColor = If(Index_T = 6, Color.Lime, Color.White)
@@ -305,8 +280,6 @@ errWriteDB_PLC:
         Button9.BackColor = If(Index_T = 24, Color.Lime, Color.White)
         Button10.BackColor = If(Index_T = 27, Color.Lime, Color.White)
 
-        ' Only 0 and 1 change the stop button; any other value leaves its colour and text as they
-        ' were.
         Select Case (CommStop(Index_M))
             Case 0  'imposta bottoni in modo manuale
                 stopMacchina.BackColor = Color.Lime

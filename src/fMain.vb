@@ -6,16 +6,7 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class fMain
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
-	''' <summary>
-	''' Stays Nothing until something assigns it, so any code that uses or disposes this container
-	''' has to allow for Nothing.
-	''' </summary>
 	Private components As System.ComponentModel.IContainer
-	''' <summary>
-	''' This is Public while the rest are Friend, but since fMain itself is Friend it is still
-	''' reachable only inside this assembly. It is not declared WithEvents, so no Handles clause can
-	''' name it.
-	''' </summary>
 	Public ToolTip1 As System.Windows.Forms.ToolTip
 	Friend WithEvents _Label18_2 As System.Windows.Forms.Label
 	Friend WithEvents _Label17_7 As System.Windows.Forms.Label
@@ -135,22 +126,12 @@ Partial Friend Class fMain
 	Friend WithEvents _Label4_0 As System.Windows.Forms.Label
 	Friend WithEvents _Label3_0 As System.Windows.Forms.Label
 	Friend WithEvents _Label2_0 As System.Windows.Forms.Label
-	''' <summary>
-	''' A VB6 compatibility ButtonArray raises one event for all of its member buttons. The handler
-	''' has to ask the array for the member's index, through GetIndex on the sender, to tell which
-	''' button fired, instead of relying on a separate handler per button.
-	''' </summary>
 	Friend WithEvents CmdTurno2 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents CmdTurno3 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents CmdTurno4 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents CmdTurno5 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents CmdTurno6 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents CmdTurno7 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
-	''' <summary>
-	''' As with the button arrays, a LabelArray is reached by member index. Code that writes a value
-	''' into a label picks it through the index, so the array's indexes and the code's index
-	''' arithmetic have to agree.
-	''' </summary>
 	Friend WithEvents Label10 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
 	Friend WithEvents Label11 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
 	Friend WithEvents Label12 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
@@ -170,11 +151,6 @@ Partial Friend Class fMain
 	Friend WithEvents Label9 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
 	Friend WithEvents Start As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents Start1 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
-	''' <summary>
-	''' TextBoxArray members are reached as Text1(index) rather than by field name. Both this array
-	''' and the individual text box fields can refer to the same control, so a change made through
-	''' either is visible through the other.
-	''' </summary>
 	Friend WithEvents Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
 	Friend WithEvents Text10 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
 	Friend WithEvents Text11 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
@@ -199,10 +175,6 @@ Partial Friend Class fMain
 	Friend WithEvents StatusBar1 As System.Windows.Forms.StatusStrip
 	Friend WithEvents cmdMacchina7 As System.Windows.Forms.Button
 	Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-	''' <summary>
-	''' These stand-alone buttons and the TextBox and Label fields after them are plain controls,
-	''' outside any compatibility array. Each one is addressed only through its own field.
-	''' </summary>
 	Friend WithEvents Button1 As System.Windows.Forms.Button
 	Friend WithEvents Button2 As System.Windows.Forms.Button
 	Friend WithEvents Button3 As System.Windows.Forms.Button
@@ -258,11 +230,6 @@ Partial Friend Class fMain
 	Friend WithEvents Label40 As System.Windows.Forms.Label
 	Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
 	Friend WithEvents Label41 As System.Windows.Forms.Label
-	''' <summary>
-	''' Field declaration order has no effect on layout, tab order or z-order; those come from how
-	''' the controls are set up and added. Declaring CmdTurno1 apart from CmdTurno2 to CmdTurno7
-	''' changes nothing at run time.
-	''' </summary>
 	Friend WithEvents CmdTurno1 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents Label42 As System.Windows.Forms.Label
 	Friend WithEvents Label43 As System.Windows.Forms.Label
@@ -283,19 +250,8 @@ Partial Friend Class fMain
 	Friend WithEvents Label56 As System.Windows.Forms.Label
 #End Region
 	
-	''' <summary>
-	''' A class-level Const with no modifier is Private and implicitly Shared. Only fMain code can
-	''' read it, and it is the same for every fMain instance. Its value is substituted at compile
-	''' time, so changing it takes a rebuild. Used in an expression with Integer operands, the Short
-	''' widens without a cast.
-	''' </summary>
 	Const NUM_PARTS As Short = 3
 	
-	''' <summary>
-	''' A class-level Dim is Private and per instance. The flag starts False because Boolean fields
-	''' default to False, so any read before the first assignment sees False. A second fMain
-	''' instance would carry its own separate flag.
-	''' </summary>
 	Dim PLCOpen As Boolean
 	'ADR PLC
 	Dim PLC_Node As modLibNoDave.PLC_AdrType
