@@ -1,9 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.VisualBasic.PowerPacks
-Imports System.Timers
-Imports Microsoft.VisualBasic.Compatibility
-Imports System.ComponentModel
 
 Partial Friend Class fMain
 	Inherits System.Windows.Forms.Form
